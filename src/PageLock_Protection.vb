@@ -1,0 +1,103 @@
+Option Explicit On
+
+Friend Module PageLock_Protection
+
+    Public Function ReturnPathFromFile(ByRef RequestedFileName As String) As String
+
+        Dim RetFileName As String
+        RetFileName = StripFileNamePath(RequestedFileName)
+        ' The path is everything before the first occurrence of the file name, including the
+        ' trailing backslash. For example, "C:\a\b.htm" gives "C:\a\". A name with no backslash
+        ' gives an empty path.
+        Dim PathLen As Short = CShort(InStr(1, RequestedFileName, RetFileName, CompareMethod.Binary) - 1)
+        Dim ReturnPath As String = Mid(RequestedFileName, 1, PathLen)
+        ReturnPathFromFile = ReturnPath
+
+    End Function
+    ''' <summary>
+    ''' With no declared type this returns Object. It returns Nothing when there is no period or the
+    ''' last period comes before the last backslash, as in "C:\x.y\file".
+    ''' </summary>
+    Public Function GetFileExtension(ByVal Filename As String)
+
+        Dim periodpos As Integer, backslashpos As Integer
+        For periodpos = Len(Filename) To 1 Step -1
+            If Mid(Filename, periodpos, 1) = "." Then Exit For
+        Next
+        For backslashpos = Len(Filename) To 1 Step -1
+            If Mid(Filename, backslashpos, 1) = "\" Then Exit For
+        Next
+
+        If backslashpos > periodpos Then Exit Function
+        If periodpos <> 0 Then GetFileExtension = Mid(Filename, periodpos + 1, Len(Filename) - periodpos)
+
+    End Function
+    Public Function OpenFileLogic(ByVal RequestedFileName As String) As String
+
+        On Error GoTo ErrHandler
+        Dim fso As Object
+
+        Dim ts As Object
+        fso = CreateObject("Scripting.FileSystemObject")
+        ts = fso.GetFile(RequestedFileName)
+        ' Mode 1 opens for reading, and format 0 reads the file as ASCII.
+        ts = ts.OpenAsTextStream(1, 0)
+        OpenFileLogic = ts.ReadAll
+        ts.Close()
+
+        Exit Function
+
+ErrHandler:
+
+        ' ReadAll on an empty file raises error 62. Resuming skips to Close, so the result is
+        ' Nothing instead of an error message.
+        If Err.Number = 62 Then
+            If FileLen(RequestedFileName) = 0 Then Resume Next
+        End If
+        Call Error_Handler.GeneralFileError(Err.Number)
+
+        Exit Function
+
+    End Function
+    Public Sub SaveSecureFile(ByVal RequestedFileName As String, ByVal DataToSave As String)
+
+        If System.IO.File.Exists(RequestedFileName) Then
+            MsgBox("A file with the name " & Chr(34) & RequestedFileName & Chr(34) & " already exists. Each time you save a Source-Secured document, you must create a new file name. Please specify a unique name and then try again.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Source Secured Document Filename Must be Unique")
+            Exit Sub
+        End If
+
+        On Error GoTo ErrHandler
+        Dim fso As Object, ts As Object
+        fso = CreateObject("Scripting.FileSystemObject")
+        ' overwrite is False, so this fails if the file appeared after the existence check, and
+        ' the ASCII output then goes to the error handler.
+        ts = fso.CreateTextFile(RequestedFileName, False, False)
+        ts.WriteLine(DataToSave)
+        ts.Close()
+        Exit Sub
+
+ErrHandler:
+
+        Call Error_Handler.GeneralFileError(Err.Number)
+
+    End Sub
+    Public Function StripFileNamePath(ByRef t As String) As String
+
+        On Error Resume Next
+        Dim ch As Short
+        Dim rtnPath As String
+        Dim st As Short
+        rtnPath = t
+        ' Finds the last backslash. Without one the whole input is returned, and forward slashes
+        ' are not treated as separators.
+        st = CShort(InStr(t, "\", CompareMethod.Binary))
+        While st <> 0
+            ch = st
+            st = CShort(InStr(ch + 1, t, "\", CompareMethod.Binary))
+        End While
+        If ch > 0 Then rtnPath = Mid(t, (ch + 1))
+        StripFileNamePath = rtnPath
+
+    End Function
+
+End Module

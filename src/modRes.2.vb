@@ -1,0 +1,216 @@
+Imports System.Runtime.InteropServices
+Imports Microsoft.Win32
+
+''' <summary>
+''' Win32 declarations for drawing, window placement and display modes, plus the lookups that decide
+''' whether the product is registered.
+''' </summary>
+Module modRes
+
+
+    Public Declare Function BitBlt Lib "gdi32.dll" (ByVal hDestDC As Long, ByVal x As Long, ByVal y As Long, ByVal nWidth As Long, ByVal nHeight As Long, ByVal hSrcDC As Long, ByVal xSrc As Long, ByVal ySrc As Long, ByVal dwRop As Long) As Long
+
+    ''' <summary>
+    ''' Length must hold the structure's byte size before the structure is passed to the window
+    ''' placement calls.
+    ''' </summary>
+    Public Structure WINDOWPLACEMENT
+        Dim Length As Integer
+        Dim Flags As Integer
+        Dim ShowCmd As Integer
+        Dim ptMinPosition As POINTAPI
+        Dim ptMaxPosition As POINTAPI
+        Dim rcNormalPosition As RECT
+    End Structure
+
+    ''' <summary>
+    ''' dwVerInfoSize must hold the structure's byte size before the system fills the structure.
+    ''' </summary>
+    <StructLayout(LayoutKind.Sequential)> Public Structure OSVERSIONINFO
+        Dim dwVerInfoSize As Integer  ' Size
+        Dim dwMajorVersion As Integer
+        Dim dwMinorVersion As Integer ' Version
+        Dim dwBuildNumber As Integer  ' Build Number
+        Dim dwPlatformID As Integer   ' Operating System
+        Dim szCSDVersion As String    ' Service Pack Info
+    End Structure
+
+#Region " Change Display resolution "
+    <StructLayout(LayoutKind.Sequential)>
+    Public Structure POINTAPI
+        Dim x As Integer
+        Dim y As Integer
+    End Structure
+
+    ''' <summary>
+    ''' dmSize must hold the structure's byte size before EnumDisplaySettings or
+    ''' ChangeDisplaySettings reads it.
+    ''' </summary>
+    <StructLayout(LayoutKind.Sequential)>
+    Public Structure DEVMODE
+        'The size of the structure in bytes.
+        Dim dmSize As Short
+
+        'Reserved for system use.
+        Dim dmDriverVersion As Short
+
+        'Reserved for system use.
+        Dim dmDriverExtra As Short
+
+        'Reserved for system use.
+        Dim dmSpecVersion As Short
+
+        'Can be one or more of the following values:
+
+        Const DM_BITSPERPEL = &H40000
+        ''' <summary>
+        ''' These flags are ORed into dmFields to say which fields ChangeDisplaySettings applies.
+        ''' For example DM_PELSWIDTH Or DM_PELSHEIGHT gives &amp;H180000 and changes only the
+        ''' resolution.
+        ''' </summary>
+        Const DM_PELSWIDTH = &H80000
+        Const DM_PELSHEIGHT = &H100000
+        Const DM_DISPLAYFLAGS = &H200000
+        Const DM_DISPLAYFREQUENCY = &H400000
+
+        'Identifies the fields in the structure that are initialized and 
+        'that the print driver will use. 
+        Dim dmFields As Integer
+
+        Dim dmPosition As POINTAPI
+
+        'Selects the orientation of the output page.
+        Dim dmDisplayOrientation As Integer
+
+        'Specifies how the page is to be positioned relative to the paper. 
+        Dim dmDisplayFixedOutput As Integer
+
+        'The number of color pins a color printer has.
+        Dim dmColor As Short
+
+        'Not used; must be zero.
+        Dim dmDuplex As Short
+
+        'Not used; must be zero.
+        Dim dmYResolution As Short
+
+        'Not used; must be zero.
+        Dim dmTTOption As Short
+
+        'Not used; must be zero.
+        Dim dmCollate As Short
+
+        'Driver-defined name of the printer.
+        <VBFixedString(32), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValArray)> Public dmDeviceName As Char()
+
+        'Size in bytes, of private driver-data.
+        Dim dmLogPixels As Short
+
+        'Bitmap depth
+        Dim dmBitsPerPel As Integer
+
+        'Selects a particular printer model driver as configured by the user
+        'Paper width, if the value is below 0x0100 the unit of measurement is microns, 
+        'otherwise the unit is 1/10 of a millimeter.
+        Dim dmPelsWidth As Integer
+
+        'The value is honored only on those drivers that set the 
+        'DM_PAPERLENGTH bit in the dmFields member.
+        'Paper height, if the value is below 0x0100 the unit of measurement is microns, 
+        'otherwise the unit is 1/10 of a millimeter.
+        Dim dmPelsHeight As Integer
+
+        'Indicates the display mode.
+        Dim dmLogPixels2 As Integer()
+
+        'The frequency, in hertz (cycles per second),of the display device
+        'in a particular mode.
+        Dim dmDisplayFrequency As Integer
+        Dim dmReserved2 As Integer()
+
+        'Not used; must be zero.
+        Dim dmICMMethod As Integer
+        Dim dmICMIntent As Integer
+        Dim dmMediaType As Integer
+        Dim dmDitherType As Integer
+        Dim dmReserved1 As Integer
+        Dim dmReserved2B As Integer
+        Dim dmPanningWidth As Integer
+        Dim dmPanningHeight As Integer
+    End Structure
+
+    'Changes the display settings to those specified in a DEVMODE structure. 
+    <DllImport("User32.dll", SetLastError:=True)>
+    Public Function ChangeDisplaySettings(ByVal lpDevMode As DEVMODE, ByVal dwFlags As Int32) As Int32
+    End Function
+
+    'Retrieves information about one of the graphics modes for a display device. 
+    <DllImport("User32.dll", SetLastError:=True)>
+    Public Function EnumDisplaySettings(ByVal deviceName As String, ByVal modeNum As Int32, ByRef devMode As DEVMODE) As Int32
+    End Function
+#End Region
+
+#Region " Registration Code Routines "
+
+    ''' <summary>
+    ''' Registration means only a non-empty RegUser value for the current Windows user.
+    ''' </summary>
+    Public Function RegUser() As Boolean
+        Return GetUser() <> ""
+    End Function
+
+    Private Function GetUser() As String
+        Dim KeyR As RegistryKey
+        Dim sUser As String
+        ' OpenSubKey with one argument opens the key read-only, so nothing here changes the
+        ' registration.
+        KeyR = Registry.CurrentUser.OpenSubKey("Software\EvmeTor\PageLock\Registration")
+            ' The "" default comes back when the key exists but holds no RegUser value.
+            sUser = KeyR.GetValue("RegUser", "")
+        KeyR.Close()
+        Return sUser
+    End Function
+
+    Public Function ReturnUser() As String
+        Dim UserName As String
+
+        UserName = GetUser()
+
+        If RegExist() = False Then
+            ReturnUser = "[This product is unregistered]"
+        End If
+        ReturnUser = UserName
+    End Function
+
+    ''' <summary>
+    ''' Returns False when the key is missing, when RegUser is absent, and when it is an empty
+    ''' string.
+    ''' </summary>
+    Private Function RegExist() As Boolean
+        Dim KeyR As RegistryKey
+        Dim sUser As String
+
+        'Fetch the value of the string "RegUser" from 
+        'the registry location defined by the constants in the 
+        'declarations section.  If it is not found, use the string 
+        '"No Registry Entry"
+        KeyR = Registry.CurrentUser.OpenSubKey("Software\EvmeTor\PageLock\Registration")
+        ' A missing key leaves sUser as Nothing, which compares equal to "" in Visual Basic, so
+        ' the product reads as unregistered.
+        If KeyR Is Nothing Then
+        Else
+            sUser = KeyR.GetValue("RegUser", "")
+            KeyR.Close()
+        End If
+
+
+        'is it registered?
+        If sUser = "" Then
+            RegExist = False
+        Else
+            RegExist = True
+        End If
+    End Function
+#End Region
+
+End Module
