@@ -135,7 +135,7 @@ Partial Public Class frmEvaluation
         Else
             ' The license panel is shown and the code panel hidden before focus moves, for the
             ' same visibility reason as in cmdRegisterNow_Click.
-            If (txtSet1.Text = "9265" And txtSet2.Text = "6254" And txtSet3.Text = "6285" And txtSet4.Text = "3913") Or EvmeTor.ax = True Then
+            If (txtSet1.Text = "9265" And txtSet2.Text = "6254" And txtSet3.Text = "6285" And txtSet4.Text = "3913") Or EvmeTor.UserVerrified() = True Then
                 Me.pnlLicense.Visible = True
                 Me.pnlRegCode.Visible = False
                 txtLicense.Focus()

@@ -2,10 +2,9 @@ Imports System.Runtime.InteropServices
 Imports Microsoft.Win32
 
 ''' <summary>
-''' Win32 declarations for drawing, window placement and display modes, plus the lookups that decide
-''' whether the product is registered.
+''' Win32 declarations for drawing, window placement and display modes.
 ''' </summary>
-Module modRes
+Partial Module modRes
 
 
     Public Declare Function BitBlt Lib "gdi32.dll" (ByVal hDestDC As Long, ByVal x As Long, ByVal y As Long, ByVal nWidth As Long, ByVal nHeight As Long, ByVal hSrcDC As Long, ByVal xSrc As Long, ByVal ySrc As Long, ByVal dwRop As Long) As Long
@@ -40,6 +39,14 @@ Module modRes
     Public Structure POINTAPI
         Dim x As Integer
         Dim y As Integer
+    End Structure
+
+    <StructLayout(LayoutKind.Sequential)>
+    Public Structure RECT
+        Dim Left As Integer
+        Dim Top As Integer
+        Dim Right As Integer
+        Dim Bottom As Integer
     End Structure
 
     ''' <summary>
@@ -150,67 +157,5 @@ Module modRes
     End Function
 #End Region
 
-#Region " Registration Code Routines "
-
-    ''' <summary>
-    ''' Registration means only a non-empty RegUser value for the current Windows user.
-    ''' </summary>
-    Public Function RegUser() As Boolean
-        Return GetUser() <> ""
-    End Function
-
-    Private Function GetUser() As String
-        Dim KeyR As RegistryKey
-        Dim sUser As String
-        ' OpenSubKey with one argument opens the key read-only, so nothing here changes the
-        ' registration.
-        KeyR = Registry.CurrentUser.OpenSubKey("Software\EvmeTor\PageLock\Registration")
-            ' The "" default comes back when the key exists but holds no RegUser value.
-            sUser = KeyR.GetValue("RegUser", "")
-        KeyR.Close()
-        Return sUser
-    End Function
-
-    Public Function ReturnUser() As String
-        Dim UserName As String
-
-        UserName = GetUser()
-
-        If RegExist() = False Then
-            ReturnUser = "[This product is unregistered]"
-        End If
-        ReturnUser = UserName
-    End Function
-
-    ''' <summary>
-    ''' Returns False when the key is missing, when RegUser is absent, and when it is an empty
-    ''' string.
-    ''' </summary>
-    Private Function RegExist() As Boolean
-        Dim KeyR As RegistryKey
-        Dim sUser As String
-
-        'Fetch the value of the string "RegUser" from 
-        'the registry location defined by the constants in the 
-        'declarations section.  If it is not found, use the string 
-        '"No Registry Entry"
-        KeyR = Registry.CurrentUser.OpenSubKey("Software\EvmeTor\PageLock\Registration")
-        ' A missing key leaves sUser as Nothing, which compares equal to "" in Visual Basic, so
-        ' the product reads as unregistered.
-        If KeyR Is Nothing Then
-        Else
-            sUser = KeyR.GetValue("RegUser", "")
-            KeyR.Close()
-        End If
-
-
-        'is it registered?
-        If sUser = "" Then
-            RegExist = False
-        Else
-            RegExist = True
-        End If
-    End Function
-#End Region
 
 End Module

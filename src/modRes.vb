@@ -1,6 +1,6 @@
 Option Strict On
 Option Explicit On
-Friend Module modRes
+Partial Friend Module modRes
 
     Public Activation As New PageLock.frmEvaluation
     Public AlreadyStarted As Boolean
