@@ -100,4 +100,25 @@ ErrHandler:
 
     End Function
 
+    ''' <summary>
+    ''' Writes every character of the page as a %XX escape, or %uXXXX above 255, inside one script
+    ''' that unescapes and writes it, so a browser shows the same page while its source cannot be
+    ''' read as it stands.
+    ''' </summary>
+    Public Function SecurePageSource(ByVal PageSource As String) As String
+
+        Dim EscapedSource As New System.Text.StringBuilder
+        Dim pos As Integer, CharCode As Integer
+        For pos = 1 To Len(PageSource)
+            CharCode = AscW(Mid(PageSource, pos, 1))
+            If CharCode > 255 Then
+                EscapedSource.Append("%u" & Right("000" & Hex(CharCode), 4))
+            Else
+                EscapedSource.Append("%" & Right("0" & Hex(CharCode), 2))
+            End If
+        Next
+        SecurePageSource = "<script language=""JavaScript"">document.write(unescape(""" & EscapedSource.ToString() & """));</script>"
+
+    End Function
+
 End Module
