@@ -1,5 +1,4 @@
 Imports System.Runtime.InteropServices
-Imports Microsoft.Win32
 
 ''' <summary>
 ''' Win32 declarations for drawing, window placement and display modes.
