@@ -84,7 +84,7 @@ Module Error_Handler
             Case 67
                 ReturnMsg = "There are too many files open." & vbNewLine & "Please close some, and try again."
                 MsgBox(ReturnMsg, MsgBoxStyle.OKOnly + MsgBoxStyle.Critical, "Too Many Files Open")
-                Resume Next
+                Exit Function
             Case 7
                 'OUT OF MEMORY
                 ReturnMsg = "There is not enough memory to complete the operation." & vbNewLine & "Please close some applications, and then try again."

@@ -84,6 +84,7 @@ Public Class MainWindowTests
         Assert.AreEqual("File Not Found", MessageTitle(Sub() GeneralFileError(53)))
         Assert.AreEqual("File Already Exists", MessageTitle(Sub() GeneralFileError(58)))
         Assert.AreEqual("Unknown Error", MessageTitle(Sub() GeneralFileError(12345)))
+        Assert.AreEqual("Too Many Files Open", MessageTitle(Sub() GeneralFileError(67)))
     End Sub
 
     <Test>
