@@ -6,7 +6,7 @@ Imports System.Runtime.InteropServices
 Partial Module modRes
 
 
-    Public Declare Function BitBlt Lib "gdi32.dll" (ByVal hDestDC As Long, ByVal x As Long, ByVal y As Long, ByVal nWidth As Long, ByVal nHeight As Long, ByVal hSrcDC As Long, ByVal xSrc As Long, ByVal ySrc As Long, ByVal dwRop As Long) As Long
+    Public Declare Function BitBlt Lib "gdi32.dll" (ByVal hDestDC As IntPtr, ByVal x As Integer, ByVal y As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hSrcDC As IntPtr, ByVal xSrc As Integer, ByVal ySrc As Integer, ByVal dwRop As Integer) As Integer
 
     ''' <summary>
     ''' Length must hold the structure's byte size before the structure is passed to the window
@@ -54,17 +54,20 @@ Partial Module modRes
     ''' </summary>
     <StructLayout(LayoutKind.Sequential)>
     Public Structure DEVMODE
-        'The size of the structure in bytes.
-        Dim dmSize As Short
+        'Driver-defined name of the printer.
+        <VBFixedString(32), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValArray, SizeConst:=32)> Public dmDeviceName As Char()
+
+        'Reserved for system use.
+        Dim dmSpecVersion As Short
 
         'Reserved for system use.
         Dim dmDriverVersion As Short
 
-        'Reserved for system use.
-        Dim dmDriverExtra As Short
+        'The size of the structure in bytes.
+        Dim dmSize As Short
 
         'Reserved for system use.
-        Dim dmSpecVersion As Short
+        Dim dmDriverExtra As Short
 
         'Can be one or more of the following values:
 
@@ -106,8 +109,8 @@ Partial Module modRes
         'Not used; must be zero.
         Dim dmCollate As Short
 
-        'Driver-defined name of the printer.
-        <VBFixedString(32), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValArray)> Public dmDeviceName As Char()
+        'Name of the paper form; not used by a display.
+        <VBFixedString(32), MarshalAs(UnmanagedType.ByValArray, SizeConst:=32)> Public dmFormName As Char()
 
         'Size in bytes, of private driver-data.
         Dim dmLogPixels As Short
@@ -127,12 +130,11 @@ Partial Module modRes
         Dim dmPelsHeight As Integer
 
         'Indicates the display mode.
-        Dim dmLogPixels2 As Integer()
+        Dim dmLogPixels2 As Integer
 
         'The frequency, in hertz (cycles per second),of the display device
         'in a particular mode.
         Dim dmDisplayFrequency As Integer
-        Dim dmReserved2 As Integer()
 
         'Not used; must be zero.
         Dim dmICMMethod As Integer
@@ -147,7 +149,7 @@ Partial Module modRes
 
     'Changes the display settings to those specified in a DEVMODE structure. 
     <DllImport("User32.dll", SetLastError:=True)>
-    Public Function ChangeDisplaySettings(ByVal lpDevMode As DEVMODE, ByVal dwFlags As Int32) As Int32
+    Public Function ChangeDisplaySettings(ByRef lpDevMode As DEVMODE, ByVal dwFlags As Int32) As Int32
     End Function
 
     'Retrieves information about one of the graphics modes for a display device. 
