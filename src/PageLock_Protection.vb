@@ -6,10 +6,10 @@ Friend Module PageLock_Protection
 
         Dim RetFileName As String
         RetFileName = StripFileNamePath(RequestedFileName)
-        ' The path is everything before the first occurrence of the file name, including the
+        ' The path is everything before the last occurrence of the file name, including the
         ' trailing backslash. For example, "C:\a\b.htm" gives "C:\a\". A name with no backslash
         ' gives an empty path.
-        Dim PathLen As Short = CShort(InStr(1, RequestedFileName, RetFileName, CompareMethod.Binary) - 1)
+        Dim PathLen As Short = CShort(InStrRev(RequestedFileName, RetFileName, -1, CompareMethod.Binary) - 1)
         Dim ReturnPath As String = Mid(RequestedFileName, 1, PathLen)
         ReturnPathFromFile = ReturnPath
 
@@ -79,6 +79,15 @@ ErrHandler:
 ErrHandler:
 
         Call Error_Handler.GeneralFileError(Err.Number)
+        ' A stream that was opened is closed and the partial file it left is removed, passing over
+        ' a second failure on the way.
+        If Not ts Is Nothing Then Resume RemovePartialFile
+        Exit Sub
+
+RemovePartialFile:
+        On Error Resume Next
+        ts.Close()
+        System.IO.File.Delete(RequestedFileName)
 
     End Sub
     Public Function StripFileNamePath(ByRef t As String) As String
