@@ -70,7 +70,7 @@ Partial Public Class frmEvaluation
         End If
     End Sub
 
-    Private Sub Panel1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlPromo.Paint
+    Private Sub pnlPromo_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlPromo.Paint
 
     End Sub
 
