@@ -54,8 +54,8 @@ Partial Module modRes
     ''' </summary>
     <StructLayout(LayoutKind.Sequential)>
     Public Structure DEVMODE
-        'Driver-defined name of the printer.
-        <VBFixedString(32), System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValArray, SizeConst:=32)> Public dmDeviceName As Char()
+        'Name of the display device.
+        <VBFixedString(32), MarshalAs(UnmanagedType.ByValArray, SizeConst:=32)> Public dmDeviceName As Char()
 
         'Reserved for system use.
         Dim dmSpecVersion As Short
@@ -83,18 +83,18 @@ Partial Module modRes
         Const DM_DISPLAYFREQUENCY = &H400000
 
         'Identifies the fields in the structure that are initialized and 
-        'that the print driver will use. 
+        'that the display driver will use. 
         Dim dmFields As Integer
 
         Dim dmPosition As POINTAPI
 
-        'Selects the orientation of the output page.
+        'The orientation of the display.
         Dim dmDisplayOrientation As Integer
 
-        'Specifies how the page is to be positioned relative to the paper. 
+        'How a lower resolution is shown on a fixed-resolution display. 
         Dim dmDisplayFixedOutput As Integer
 
-        'The number of color pins a color printer has.
+        'Colour or monochrome printing; not used by a display.
         Dim dmColor As Short
 
         'Not used; must be zero.
@@ -112,25 +112,20 @@ Partial Module modRes
         'Name of the paper form; not used by a display.
         <VBFixedString(32), MarshalAs(UnmanagedType.ByValArray, SizeConst:=32)> Public dmFormName As Char()
 
-        'Size in bytes, of private driver-data.
+        'Pixels per logical inch.
         Dim dmLogPixels As Short
 
         'Bitmap depth
         Dim dmBitsPerPel As Integer
 
-        'Selects a particular printer model driver as configured by the user
-        'Paper width, if the value is below 0x0100 the unit of measurement is microns, 
-        'otherwise the unit is 1/10 of a millimeter.
+        'Width of the display in pixels.
         Dim dmPelsWidth As Integer
 
-        'The value is honored only on those drivers that set the 
-        'DM_PAPERLENGTH bit in the dmFields member.
-        'Paper height, if the value is below 0x0100 the unit of measurement is microns, 
-        'otherwise the unit is 1/10 of a millimeter.
+        'Height of the display in pixels.
         Dim dmPelsHeight As Integer
 
         'Indicates the display mode.
-        Dim dmLogPixels2 As Integer
+        Dim dmDisplayFlags As Integer
 
         'The frequency, in hertz (cycles per second),of the display device
         'in a particular mode.
@@ -142,7 +137,7 @@ Partial Module modRes
         Dim dmMediaType As Integer
         Dim dmDitherType As Integer
         Dim dmReserved1 As Integer
-        Dim dmReserved2B As Integer
+        Dim dmReserved2 As Integer
         Dim dmPanningWidth As Integer
         Dim dmPanningHeight As Integer
     End Structure
