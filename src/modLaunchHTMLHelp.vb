@@ -13,7 +13,7 @@ Module modLaunchHTMLHelp
     Public Const HH_GET_WIN_HANDLE As Short = &H6S '6
     Public Const HH_DISPLAY_TEXT_POPUP As Short = &HEs
     Public Const HH_HELP_CONTENT As Short = &HFs
-    Public Const HH_TP_HELP_CONEXTMENU As Short = &H10s
+    Public Const HH_TP_HELP_CONTEXTMENU As Short = &H10s
     Public Const HH_TP_HELP_WM_HELP As Short = &H11s
 
     ''' <summary>
