@@ -7,9 +7,6 @@ Module Error_Handler
     ''' </summary>
     Public Function GeneralErrorHandler(ByVal ErrNumber As Integer) As Integer
         Dim ReturnMsg As String
-        Dim CRLF As String
-
-        CRLF = Chr(13) & Chr(10)
 
         Select Case ErrNumber
             Case 7 'Out of memory
