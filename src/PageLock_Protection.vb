@@ -9,9 +9,8 @@ Friend Module PageLock_Protection
         ' The path is everything before the last occurrence of the file name, including the
         ' trailing backslash. For example, "C:\a\b.htm" gives "C:\a\". A name with no backslash
         ' gives an empty path.
-        Dim PathLen As Short = CShort(InStrRev(RequestedFileName, RetFileName, -1, CompareMethod.Binary) - 1)
-        Dim ReturnPath As String = Mid(RequestedFileName, 1, PathLen)
-        ReturnPathFromFile = ReturnPath
+        Dim PathLen As Integer = InStrRev(RequestedFileName, RetFileName, -1, CompareMethod.Binary) - 1
+        ReturnPathFromFile = Mid(RequestedFileName, 1, PathLen)
 
     End Function
     ''' <summary>
@@ -90,22 +89,22 @@ RemovePartialFile:
         System.IO.File.Delete(RequestedFileName)
 
     End Sub
-    Public Function StripFileNamePath(ByRef t As String) As String
+    Public Function StripFileNamePath(ByRef RequestedFileName As String) As String
 
         On Error Resume Next
-        Dim ch As Short
-        Dim rtnPath As String
-        Dim st As Short
-        rtnPath = t
+        Dim backslashpos As Integer
+        Dim RetFileName As String
+        Dim nextpos As Integer
+        RetFileName = RequestedFileName
         ' Finds the last backslash. Without one the whole input is returned, and forward slashes
         ' are not treated as separators.
-        st = CShort(InStr(t, "\", CompareMethod.Binary))
-        While st <> 0
-            ch = st
-            st = CShort(InStr(ch + 1, t, "\", CompareMethod.Binary))
+        nextpos = InStr(RequestedFileName, "\", CompareMethod.Binary)
+        While nextpos <> 0
+            backslashpos = nextpos
+            nextpos = InStr(backslashpos + 1, RequestedFileName, "\", CompareMethod.Binary)
         End While
-        If ch > 0 Then rtnPath = Mid(t, (ch + 1))
-        StripFileNamePath = rtnPath
+        If backslashpos > 0 Then RetFileName = Mid(RequestedFileName, backslashpos + 1)
+        StripFileNamePath = RetFileName
 
     End Function
 
